@@ -42,10 +42,10 @@ Public Class Servicos
 
     Private Function CalculaHash(texto As String, salt As Byte()) As String
         Using hasher As New System.Security.Cryptography.Rfc2898DeriveBytes(texto, salt, 10000)
-            Dim hash_Bytes = hasher.GetBytes(32)
+            Dim hashBytes = hasher.GetBytes(32)
             ' Layout is salt hex, a colon, then hash hex: 16 salt bytes give 32 characters and 32
             ' hash bytes give 64. ConfereHash parses this layout.
-            Return Replace(BitConverter.ToString(salt), "-", "") & ":" & Replace(BitConverter.ToString(hash_Bytes), "-", "")
+            Return Replace(BitConverter.ToString(salt), "-", "") & ":" & Replace(BitConverter.ToString(hashBytes), "-", "")
         End Using
     End Function
 
